@@ -47,7 +47,7 @@ Friend Class ExitButtons
 #End Region
 	
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
-		
+		Me.Close()
 		
 	End Sub
 End Class

@@ -40,4 +40,12 @@ Public Class ExitButtonsTests
 		fresh.Dispose()
 		second.Dispose()
 	End Sub
+
+	<Fact> Public Sub QuitClosesTheForm()
+		Dim shown As ExitButtons = ExitButtons.DefInstance
+		shown.Show()
+		shown.Command5.PerformClick()
+		Assert.True(shown.IsDisposed)
+		Assert.False(ExitButtons.DefInstance.IsDisposed)
+	End Sub
 End Class
