@@ -66,7 +66,7 @@ Partial Class ExitButtons
         Me.Command8.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command8.Location = New System.Drawing.Point(149, 142)
         Me.Command8.Name = "Command8"
-        Me.Command8.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command8.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command8.Size = New System.Drawing.Size(100, 34)
         Me.Command8.TabIndex = 7
         Me.Command8.Text = "Alto"
@@ -79,7 +79,7 @@ Partial Class ExitButtons
         Me.Command7.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command7.Location = New System.Drawing.Point(146, 78)
         Me.Command7.Name = "Command7"
-        Me.Command7.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command7.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command7.Size = New System.Drawing.Size(100, 34)
         Me.Command7.TabIndex = 6
         Me.Command7.Text = "Pare"
@@ -92,7 +92,7 @@ Partial Class ExitButtons
         Me.Command3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command3.Location = New System.Drawing.Point(279, 144)
         Me.Command3.Name = "Command3"
-        Me.Command3.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command3.Size = New System.Drawing.Size(100, 34)
         Me.Command3.TabIndex = 5
         Me.Command3.Text = "Anschlag"
@@ -105,7 +105,7 @@ Partial Class ExitButtons
         Me.Command2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command2.Location = New System.Drawing.Point(277, 206)
         Me.Command2.Name = "Command2"
-        Me.Command2.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command2.Size = New System.Drawing.Size(100, 34)
         Me.Command2.TabIndex = 4
         Me.Command2.Text = "Arresto"
@@ -118,7 +118,7 @@ Partial Class ExitButtons
         Me.Command10.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command10.Location = New System.Drawing.Point(146, 206)
         Me.Command10.Name = "Command10"
-        Me.Command10.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command10.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command10.Size = New System.Drawing.Size(100, 34)
         Me.Command10.TabIndex = 3
         Me.Command10.Text = "Basta"
@@ -131,7 +131,7 @@ Partial Class ExitButtons
         Me.Command6.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command6.Location = New System.Drawing.Point(21, 142)
         Me.Command6.Name = "Command6"
-        Me.Command6.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command6.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command6.Size = New System.Drawing.Size(100, 34)
         Me.Command6.TabIndex = 2
         Me.Command6.Text = "Stop"
@@ -144,7 +144,7 @@ Partial Class ExitButtons
         Me.Command5.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command5.Location = New System.Drawing.Point(21, 78)
         Me.Command5.Name = "Command5"
-        Me.Command5.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command5.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command5.Size = New System.Drawing.Size(100, 34)
         Me.Command5.TabIndex = 1
         Me.Command5.Text = "Quit"
@@ -157,7 +157,7 @@ Partial Class ExitButtons
         Me.Command4.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Command4.Location = New System.Drawing.Point(21, 206)
         Me.Command4.Name = "Command4"
-        Me.Command4.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Command4.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Command4.Size = New System.Drawing.Size(100, 34)
         Me.Command4.TabIndex = 0
         Me.Command4.Text = "Exit"
@@ -170,7 +170,7 @@ Partial Class ExitButtons
         Me.Label1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label1.Location = New System.Drawing.Point(21, 22)
         Me.Label1.Name = "Label1"
-        Me.Label1.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Label1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label1.Size = New System.Drawing.Size(100, 33)
         Me.Label1.TabIndex = 11
         Me.Label1.Text = "English"
@@ -183,7 +183,7 @@ Partial Class ExitButtons
         Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label2.Location = New System.Drawing.Point(149, 22)
         Me.Label2.Name = "Label2"
-        Me.Label2.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label2.Size = New System.Drawing.Size(100, 33)
         Me.Label2.TabIndex = 10
         Me.Label2.Text = "Spanish"
@@ -196,7 +196,7 @@ Partial Class ExitButtons
         Me.Label3.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Label3.Location = New System.Drawing.Point(277, 22)
         Me.Label3.Name = "Label3"
-        Me.Label3.RightToLeft = CType(0, System.Windows.Forms.RightToLeft)
+        Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label3.Size = New System.Drawing.Size(100, 33)
         Me.Label3.TabIndex = 9
         Me.Label3.Text = "Others"
