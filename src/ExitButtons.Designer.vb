@@ -204,7 +204,7 @@ Partial Class ExitButtons
         'ExitButtons
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
         Me.ClientSize = New System.Drawing.Size(400, 277)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Command9, Me.Command8, Me.Command7, Me.Command3, Me.Command2, Me.Command10, Me.Command6, Me.Command5, Me.Command4, Me.Label1, Me.Label2, Me.Label3})
         Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
